@@ -73,6 +73,35 @@ Partial Public Class Alarm
     Private ReadOnly IDPassword As String
     Private ReadOnly license As String
 
+    Public Sub New()
+        InitializeComponent()
+        xPoints1 = New List(Of Double)
+        xPoints2 = New List(Of Double)
+        yPoints1 = New List(Of Double)
+        yPoints2 = New List(Of Double)
+        xPointsAll1 = New List(Of Double)
+        xPointsAll2 = New List(Of Double)
+        yPointsAll1 = New List(Of Integer)
+        yPointsAll2 = New List(Of Integer)
+        Handle_File = New Handle_File()
+        LoadLicense(ID, IDPassword, license)
+
+        PLC_A = New ActUtlTypeLib.ActUtlTypeClass()
+        PLC_A.ActLogicalStationNumber = iLogicalStationNumber_A
+        iReturnCode = PLC_A.Open()
+        PLC_A_StateCollection = (iReturnCode = 0)
+        PLC_B = New ActUtlTypeLib.ActUtlTypeClass()
+        PLC_B.ActLogicalStationNumber = iLogicalStationNumber_B
+        iReturnCode = PLC_B.Open()
+        PLC_B_StateCollection = (iReturnCode = 0)
+
+        InitChart()
+        InitData()
+        InitGrid()
+        Alarm_Timer.Start()
+        GetData_Timer.Start()
+    End Sub
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 

@@ -1,0 +1,107 @@
+' STAND-IN for ActUtlTypeLib, the PLC maker's communication library (a Windows COM library with a
+' Mitsubishi PLC behind it), which cannot be had here. It holds only the members that the Alarm form
+' calls. The PLC's device memory is the text file plc<logical station number>.txt in the working
+' directory, one "DEVICE VALUE" per line (M5 1, D1002 480); a device not in it reads 0. Every call
+' reads the file afresh and every write saves it, so a person or a test plays the PLC by editing the
+' file. Open always connects, and every call returns 0 (success).
+Imports System.IO
+Imports System.Runtime.CompilerServices
+
+Public Class ActUtlTypeClass
+
+    Public Property ActLogicalStationNumber As Integer
+
+    Public Function Open() As Integer
+        Return 0
+    End Function
+
+    ' The block calls move size consecutive devices from device (D1002, D1003, ...). data is the first
+    ' element of the caller's array; the elements after it are read or filled in place.
+    Public Function ReadDeviceBlock(device As String, size As Integer, ByRef data As Integer) As Integer
+        Dim memory = Load()
+        For i = 0 To size - 1
+            Unsafe.Add(data, i) = Read(memory, Shift(device, i))
+        Next
+        Return 0
+    End Function
+
+    Public Function ReadDeviceBlock2(device As String, size As Integer, ByRef data As Short) As Integer
+        Dim memory = Load()
+        For i = 0 To size - 1
+            Unsafe.Add(data, i) = CShort(Read(memory, Shift(device, i)))
+        Next
+        Return 0
+    End Function
+
+    Public Function WriteDeviceBlock(device As String, size As Integer, ByRef data As Integer) As Integer
+        Dim memory = Load()
+        For i = 0 To size - 1
+            memory(Shift(device, i)) = Unsafe.Add(data, i)
+        Next
+        Save(memory)
+        Return 0
+    End Function
+
+    Public Function WriteDeviceBlock2(device As String, size As Integer, ByRef data As Short) As Integer
+        Dim memory = Load()
+        For i = 0 To size - 1
+            memory(Shift(device, i)) = Unsafe.Add(data, i)
+        Next
+        Save(memory)
+        Return 0
+    End Function
+
+    ' The random calls move the devices named in the list, one per line.
+    Public Function ReadDeviceRandom2(devices As String, size As Integer, ByRef data As Short) As Integer
+        Dim memory = Load()
+        Dim names = devices.Split(ControlChars.Lf)
+        For i = 0 To size - 1
+            Unsafe.Add(data, i) = CShort(Read(memory, names(i).Trim()))
+        Next
+        Return 0
+    End Function
+
+    Public Function WriteDeviceRandom2(devices As String, size As Integer, ByRef data As Short) As Integer
+        Dim memory = Load()
+        Dim names = devices.Split(ControlChars.Lf)
+        For i = 0 To size - 1
+            memory(names(i).Trim()) = Unsafe.Add(data, i)
+        Next
+        Save(memory)
+        Return 0
+    End Function
+
+    ' The i-th device after device: D1002 and 3 give D1005.
+    Private Shared Function Shift(device As String, i As Integer) As String
+        Dim digits = device.IndexOfAny("0123456789".ToCharArray())
+        Return device.Substring(0, digits) & (CInt(device.Substring(digits)) + i).ToString()
+    End Function
+
+    Private Shared Function Read(memory As Dictionary(Of String, Integer), device As String) As Integer
+        Dim value As Integer
+        memory.TryGetValue(device, value)
+        Return value
+    End Function
+
+    Private ReadOnly Property MemoryFile As String
+        Get
+            Return "plc" & ActLogicalStationNumber & ".txt"
+        End Get
+    End Property
+
+    Private Function Load() As Dictionary(Of String, Integer)
+        Dim memory As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+        If File.Exists(MemoryFile) Then
+            For Each line In File.ReadAllLines(MemoryFile)
+                Dim parts = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+                If parts.Length = 2 Then memory(parts(0)) = CInt(parts(1))
+            Next
+        End If
+        Return memory
+    End Function
+
+    Private Sub Save(memory As Dictionary(Of String, Integer))
+        File.WriteAllLines(MemoryFile, memory.Select(Function(entry) entry.Key & " " & entry.Value))
+    End Sub
+
+End Class
