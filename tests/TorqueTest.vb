@@ -1,0 +1,83 @@
+Public Class TorqueTest
+    Inherits FormTest
+
+    ''' <summary>A cycle's request with one peak per curve, in raw counts (4000 = 1 N·M).</summary>
+    Private Shared Sub Cycle(peak1 As Integer, peak2 As Integer)
+        Plc("M5 1", "D1500 " & peak1, "D4500 " & peak2)
+    End Sub
+
+    <Fact>
+    Public Sub ACycleIsChartedJudgedCountedListedSavedAndAnswered()
+        Plc("M5 0", "D1500 400", "D4500 520")
+        Assert.False(Pump(Function() Form.DataGridView1.Rows.Count > 0, 1.5))
+
+        Cycle(400, 520)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
+        Assert.Equal("1", Device("M6"))
+        Plc("M5 0")
+        Assert.Equal("PASS", Form.Btn_Pass1.Text)
+        Assert.Equal(Color.LimeGreen, Form.Chart1.Series(0).Color)
+        Assert.Equal("FAILED", Form.Btn_Pass2.Text)
+        Assert.Equal(Color.Red, Form.Btn_Pass2.BackColor)
+        Assert.Equal(Color.Red, Form.Chart2.Series(0).Color)
+        Assert.Equal("1", Form.LB_Good.Text)
+        Assert.Equal("1", Form.LB_NG.Text)
+        Dim row = Form.DataGridView1.Rows(0)
+        Assert.Equal("0.10000", row.Cells(0).Value)
+        Assert.Equal("0.13000", row.Cells(1).Value)
+        Assert.True(DateTime.Parse(CStr(row.Cells(2).Value)) > DateTime.Now.AddMinutes(-1))
+        ' Under Mono each C:\... path is one file name in the working directory.
+        Dim day = DateTime.Now.ToString("yyyyMMdd")
+        For Each station In {"1", "2"}
+            Dim image = Directory.GetFiles(".").Select(Function(file) Path.GetFileName(file)).Single(Function(file) file.StartsWith("C:\Image" & station & "\63042\" & day & "\"))
+            Assert.EndsWith(".PNG", image)
+            Using picture As New Bitmap(image)
+                Assert.Equal(Form.Chart1.Size, picture.Size)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub APeakEqualToTheTolerancePassesAndOneAboveItFails()
+        Cycle(480, 484)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
+        Plc("M5 0")
+        Assert.Equal("PASS", Form.Btn_Pass1.Text)
+        Assert.Equal("FAILED", Form.Btn_Pass2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheToleranceBecomesTheLimitAndGoesToThePlcInRawCounts()
+        Form.NumUD_Torque.Value = 0.05D
+        Form.Btn_Setting.PerformClick()
+        Assert.Equal("200", Device("D10"))
+        Assert.Equal("200", Device("D11"))
+
+        Cycle(200, 204)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
+        Plc("M5 0")
+        Assert.Equal("PASS", Form.Btn_Pass1.Text)
+        Assert.Equal("FAILED", Form.Btn_Pass2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResetStartsOverAndTheNextCycleWorks()
+        Cycle(520, 520)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
+        Plc("M5 0")
+        Assert.Equal("2", Form.LB_NG.Text)
+
+        Form.Btn_Clear.PerformClick()
+        Assert.Equal("Pass", Form.Btn_Pass1.Text)
+        Assert.Equal(Color.LimeGreen, Form.Btn_Pass2.BackColor)
+        Assert.Equal("0", Form.LB_NG.Text)
+        Assert.Equal("0", Form.LB_Good.Text)
+        Assert.Equal(0, Form.DataGridView1.Rows.Count)
+
+        Cycle(400, 400)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
+        Plc("M5 0")
+        Assert.Equal("2", Form.LB_Good.Text)
+        Assert.Equal("0", Form.LB_NG.Text)
+    End Sub
+End Class
