@@ -1,9 +1,15 @@
 Public Class TorqueTest
     Inherits FormTest
 
-    ''' <summary>A cycle's request with one peak per curve, in raw counts (4000 = 1 N·M).</summary>
-    Private Shared Sub Cycle(peak1 As Integer, peak2 As Integer)
+    ''' <summary>
+    ''' Asks the PLC for a cycle with one peak per curve, in raw counts (4000 = 1 N·M), lets the form
+    ''' run it, then takes the request back and leaves the rest of the PLC's memory as it is.
+    ''' </summary>
+    Private Sub Cycle(peak1 As Integer, peak2 As Integer)
+        Dim rows = Form.DataGridView1.Rows.Count
         Plc("M5 1", "D1500 " & peak1, "D4500 " & peak2)
+        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > rows))
+        File.WriteAllLines("plc0.txt", File.ReadAllLines("plc0.txt").Select(Function(line) If(line = "M5 1", "M5 0", line)))
     End Sub
 
     <Fact>
@@ -12,9 +18,7 @@ Public Class TorqueTest
         Assert.False(Pump(Function() Form.DataGridView1.Rows.Count > 0, 1.5))
 
         Cycle(400, 520)
-        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
         Assert.Equal("1", Device("M6"))
-        Plc("M5 0")
         Assert.Equal("PASS", Form.Btn_Pass1.Text)
         Assert.Equal(Color.LimeGreen, Form.Chart1.Series(0).Color)
         Assert.Equal("FAILED", Form.Btn_Pass2.Text)
@@ -38,24 +42,13 @@ Public Class TorqueTest
     End Sub
 
     <Fact>
-    Public Sub APeakEqualToTheTolerancePassesAndOneAboveItFails()
-        Cycle(480, 484)
-        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
-        Plc("M5 0")
-        Assert.Equal("PASS", Form.Btn_Pass1.Text)
-        Assert.Equal("FAILED", Form.Btn_Pass2.Text)
-    End Sub
-
-    <Fact>
-    Public Sub TheToleranceBecomesTheLimitAndGoesToThePlcInRawCounts()
+    Public Sub TheToleranceGoesToThePlcAndJudgesAnEqualPeakPassAndAHigherOneFailed()
         Form.NumUD_Torque.Value = 0.05D
         Form.Btn_Setting.PerformClick()
         Assert.Equal("200", Device("D10"))
         Assert.Equal("200", Device("D11"))
 
         Cycle(200, 204)
-        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
-        Plc("M5 0")
         Assert.Equal("PASS", Form.Btn_Pass1.Text)
         Assert.Equal("FAILED", Form.Btn_Pass2.Text)
     End Sub
@@ -63,8 +56,6 @@ Public Class TorqueTest
     <Fact>
     Public Sub ResetStartsOverAndTheNextCycleWorks()
         Cycle(520, 520)
-        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
-        Plc("M5 0")
         Assert.Equal("2", Form.LB_NG.Text)
 
         Form.Btn_Clear.PerformClick()
@@ -75,8 +66,6 @@ Public Class TorqueTest
         Assert.Equal(0, Form.DataGridView1.Rows.Count)
 
         Cycle(400, 400)
-        Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > 0))
-        Plc("M5 0")
         Assert.Equal("2", Form.LB_Good.Text)
         Assert.Equal("0", Form.LB_NG.Text)
     End Sub

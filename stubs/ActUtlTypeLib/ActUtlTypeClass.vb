@@ -15,72 +15,55 @@ Public Class ActUtlTypeClass
         Return 0
     End Function
 
-    ' The block calls move size consecutive devices from device (D1002, D1003, ...). data is the first
-    ' element of the caller's array; the elements after it are read or filled in place.
+    ' The block calls move size consecutive devices from device (D1002, D1003, ...), the random calls
+    ' the devices named in the list, one per line. data is the first element of the caller's array;
+    ' the elements after it are read or filled in place.
     Public Function ReadDeviceBlock(device As String, size As Integer, ByRef data As Integer) As Integer
-        Dim memory = Load()
-        For i = 0 To size - 1
-            Unsafe.Add(data, i) = Read(memory, Shift(device, i))
-        Next
-        Return 0
+        Return Transfer(Block(device, size), data, False)
     End Function
 
     Public Function ReadDeviceBlock2(device As String, size As Integer, ByRef data As Short) As Integer
-        Dim memory = Load()
-        For i = 0 To size - 1
-            Unsafe.Add(data, i) = CShort(Read(memory, Shift(device, i)))
-        Next
-        Return 0
+        Return Transfer(Block(device, size), data, False)
     End Function
 
     Public Function WriteDeviceBlock(device As String, size As Integer, ByRef data As Integer) As Integer
-        Dim memory = Load()
-        For i = 0 To size - 1
-            memory(Shift(device, i)) = Unsafe.Add(data, i)
-        Next
-        Save(memory)
-        Return 0
+        Return Transfer(Block(device, size), data, True)
     End Function
 
     Public Function WriteDeviceBlock2(device As String, size As Integer, ByRef data As Short) As Integer
-        Dim memory = Load()
-        For i = 0 To size - 1
-            memory(Shift(device, i)) = Unsafe.Add(data, i)
-        Next
-        Save(memory)
-        Return 0
+        Return Transfer(Block(device, size), data, True)
     End Function
 
-    ' The random calls move the devices named in the list, one per line.
     Public Function ReadDeviceRandom2(devices As String, size As Integer, ByRef data As Short) As Integer
-        Dim memory = Load()
-        Dim names = devices.Split(ControlChars.Lf)
-        For i = 0 To size - 1
-            Unsafe.Add(data, i) = CShort(Read(memory, names(i).Trim()))
-        Next
-        Return 0
+        Return Transfer(devices.Split(ControlChars.Lf).Take(size), data, False)
     End Function
 
     Public Function WriteDeviceRandom2(devices As String, size As Integer, ByRef data As Short) As Integer
+        Return Transfer(devices.Split(ControlChars.Lf).Take(size), data, True)
+    End Function
+
+    Private Function Transfer(Of T)(devices As IEnumerable(Of String), ByRef data As T, write As Boolean) As Integer
         Dim memory = Load()
-        Dim names = devices.Split(ControlChars.Lf)
-        For i = 0 To size - 1
-            memory(names(i).Trim()) = Unsafe.Add(data, i)
+        Dim i = 0
+        For Each device In devices.Select(Function(name) name.Trim())
+            If write Then
+                memory(device) = Convert.ToInt32(Unsafe.Add(data, i))
+            Else
+                Dim value As Integer
+                memory.TryGetValue(device, value)
+                Unsafe.Add(data, i) = CType(Convert.ChangeType(value, GetType(T)), T)
+            End If
+            i += 1
         Next
-        Save(memory)
+        If write Then Save(memory)
         Return 0
     End Function
 
-    ' The i-th device after device: D1002 and 3 give D1005.
-    Private Shared Function Shift(device As String, i As Integer) As String
+    ' size devices from device on: D1002 and 3 give D1002, D1003 and D1004.
+    Private Shared Function Block(device As String, size As Integer) As IEnumerable(Of String)
         Dim digits = device.IndexOfAny("0123456789".ToCharArray())
-        Return device.Substring(0, digits) & (CInt(device.Substring(digits)) + i).ToString()
-    End Function
-
-    Private Shared Function Read(memory As Dictionary(Of String, Integer), device As String) As Integer
-        Dim value As Integer
-        memory.TryGetValue(device, value)
-        Return value
+        Dim first = CInt(device.Substring(digits))
+        Return Enumerable.Range(first, size).Select(Function(number) device.Substring(0, digits) & number)
     End Function
 
     Private ReadOnly Property MemoryFile As String
