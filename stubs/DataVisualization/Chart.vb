@@ -78,14 +78,21 @@ Public Class Chart
 
         g.SetClip(plot)
         For Each strip In area.AxisY.StripLines
-            g.DrawLine(New Pen(strip.BorderColor), plot.Left, toY(strip.IntervalOffset), plot.Right, toY(strip.IntervalOffset))
+            Using pen As New Pen(strip.BorderColor)
+                g.DrawLine(pen, plot.Left, toY(strip.IntervalOffset), plot.Right, toY(strip.IntervalOffset))
+            End Using
         Next
         For Each strip In area.AxisX.StripLines
-            g.DrawLine(New Pen(strip.BorderColor), toX(strip.IntervalOffset), plot.Top, toX(strip.IntervalOffset), plot.Bottom)
+            Using pen As New Pen(strip.BorderColor)
+                g.DrawLine(pen, toX(strip.IntervalOffset), plot.Top, toX(strip.IntervalOffset), plot.Bottom)
+            End Using
         Next
         For Each line In Series
             Dim points = line.Points.Values.Select(Function(value, n) New PointF(toX(n), toY(value))).ToArray()
-            If points.Length > 1 Then g.DrawLines(New Pen(line.Color, line.BorderWidth), points)
+            If points.Length < 2 Then Continue For
+            Using pen As New Pen(line.Color, line.BorderWidth)
+                g.DrawLines(pen, points)
+            End Using
         Next
         g.ResetClip()
 
