@@ -376,6 +376,7 @@ Partial Public Class Alarm
             ' The login attempt is logged before the dialog is shown.
             SaveData("管理员登录")
             LoginForm.ShowDialog()
+            LoginForm.Dispose()
             ' The timer starts once the dialog closes, whatever the outcome of the login form.
             Timer_Login.Start()
         Else

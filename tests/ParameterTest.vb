@@ -1,12 +1,13 @@
 Public Class ParameterTest
     Inherits FormTest
 
-    ''' <summary>Clicks 管理员登录 and, inside the modal login dialog, clicks the given button after typing the password.</summary>
-    Private Sub Login(password As String, answer As Func(Of Global.Alarm.Form_Login, Button))
+    ''' <summary>Clicks 管理员登录 and, inside the modal login dialog, clicks the given button after typing the password; returns the dialog.</summary>
+    Private Function Login(password As String, answer As Func(Of Global.Alarm.Form_Login, Button)) As Global.Alarm.Form_Login
         Dim driver As New Timer With {.Interval = 100}
+        Dim dialog As Global.Alarm.Form_Login = Nothing
         AddHandler driver.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.OfType(Of Global.Alarm.Form_Login).FirstOrDefault()
+                dialog = Application.OpenForms.OfType(Of Global.Alarm.Form_Login).FirstOrDefault()
                 If dialog Is Nothing Then Return
                 driver.Stop()
                 dialog.TB_Password.Text = password
@@ -16,11 +17,12 @@ Public Class ParameterTest
         Form.Tab_Control.SelectedTab = Form.Tab_SET
         Form.Btn_Login.PerformClick()
         driver.Dispose()
-    End Sub
+        Return dialog
+    End Function
 
     <Fact>
     Public Sub TheAdministratorLogsInAndIsLockedOutByLogoutOrTimer()
-        Login("CA04", Function(dialog) dialog.Btn_Accept)
+        Assert.True(Login("CA04", Function(dialog) dialog.Btn_Accept).IsDisposed)
         Assert.Matches("^管理员登录  \S", Lines("C:\MINEZA.log").Single())
         Assert.Equal("登出", Form.Btn_Login.Text)
         Assert.True(Form.TB_Speed1.Enabled And Form.TB_Time.Enabled And Form.Btn_Speed.Enabled And Form.CB_PartNumber.Enabled)
