@@ -9,7 +9,7 @@ Public Class TorqueTest
         Dim rows = Form.DataGridView1.Rows.Count
         Plc("M5 1", "D1500 " & peak1, "D4500 " & peak2)
         Assert.True(Pump(Function() Form.DataGridView1.Rows.Count > rows))
-        File.WriteAllLines("plc0.txt", File.ReadAllLines("plc0.txt").Select(Function(line) If(line = "M5 1", "M5 0", line)))
+        Plc(File.ReadAllLines("plc0.txt").Select(Function(line) If(line = "M5 1", "M5 0", line)).ToArray())
     End Sub
 
     <Fact>
