@@ -523,7 +523,7 @@ Partial Public Class Alarm
         Dim speed11 As Int16 = Convert.ToInt16(TB_Speed11.Text)
         Dim speed12 As Int16 = Convert.ToInt16(TB_Speed12.Text)
         Dim speed13 As Int16 = Convert.ToInt16(TB_Time.Text)
-        ' A part number not in the list leaves speed14 at 0, and 0 is then written to D50.
+        ' A part number not in the list leaves speed14 at 0, and D50 then keeps the PLC's part code.
         Dim speed14 As Int16
         If CB_PartNumber.Text = "63042" Then
             speed14 = 3042
@@ -569,7 +569,7 @@ Partial Public Class Alarm
         PLC_B.WriteDeviceBlock2("D40", 1, speed11)
         PLC_B.WriteDeviceBlock2("D42", 1, speed12)
         PLC_B.WriteDeviceBlock2("D44", 1, speed13)
-        PLC_B.WriteDeviceBlock2("D50", 1, speed14)
+        If speed14 <> 0 Then PLC_B.WriteDeviceBlock2("D50", 1, speed14)
         PLC_B.WriteDeviceBlock2("D60", 1, speed15)
         PLC_B.WriteDeviceBlock2("D62", 1, speed16)
         PLC_B.WriteDeviceBlock2("D64", 1, speed17)

@@ -90,12 +90,13 @@ Public Class ParameterTest
     End Sub
 
     <Fact>
-    Public Sub APartNumberNotInTheListWritesZeroAsPartCode()
-        Plc("D50 3042")
+    Public Sub APartCodeNotInTheListIsKeptOnThePlcWhenThePresetsAreWritten()
+        Plc("D50 3999")
         Form.Tab_Control.SelectedTab = Form.Tab_SET
-        Form.CB_PartNumber.Text = "12345"
+        Form.Btn_Refresh.PerformClick()
         Form.Btn_Speed.PerformClick()
-        Assert.Equal("0", Device("D50"))
+        Assert.Equal("3999", Device("D50"))
+        Assert.Equal("0", Device("D20"))
     End Sub
 
     <Fact>
