@@ -50,9 +50,11 @@ Partial Public Class Alarm
             User1(0) = Convert.ToChar(Len)
             For Position1 = 0 To Len
                 ' Only readings above the offset are reduced, so the subtraction never makes a
-                ' value negative. A reading at or below the offset is kept as raw.
+                ' value negative. A reading at or below the offset counts as zero.
                 If Get1(Position1) > Data_Offset1 Then
                     Get1(Position1) = Get1(Position1) - Data_Offset1
+                Else
+                    Get1(Position1) = 0
                 End If
                 ' Raw counts become torque by dividing by 4000, after the station offset is
                 ' removed. For example, raw 480 with offset 80 gives 400, which is 0.1. DataSend
@@ -67,6 +69,8 @@ Partial Public Class Alarm
             For Position2 = 0 To Len
                 If Get2(Position2) > Data_Offset2 Then
                     Get2(Position2) = Get2(Position2) - Data_Offset2
+                Else
+                    Get2(Position2) = 0
                 End If
                 yPoints2.Add(Convert.ToDouble(Get2(Position2)) / 4000)
                 User2(Position2) = Get2(Position2).ToString

@@ -54,6 +54,17 @@ Public Class TorqueTest
     End Sub
 
     <Fact>
+    Public Sub TheStationOffsetIsTakenOffAndAReadingAtItCountsAsZero()
+        For Each offset In {"Data_Offset1", "Data_Offset2"}
+            GetType(Global.Alarm.Alarm).GetField(offset, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Form, 80)
+        Next
+        Cycle(80, 120)
+        Dim row = Form.DataGridView1.Rows(0)
+        Assert.Equal("0.00000", row.Cells(0).Value)
+        Assert.Equal("0.01000", row.Cells(1).Value)
+    End Sub
+
+    <Fact>
     Public Sub ResetStartsOverAndTheNextCycleWorks()
         Cycle(520, 520)
         Assert.Equal("2", Form.LB_NG.Text)
