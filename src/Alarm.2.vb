@@ -248,10 +248,8 @@ Partial Public Class Alarm
         line1.BorderColor = Color.Red
         line1.BorderDashStyle = ChartDashStyle.Solid
         Chart1.ChartAreas(0).AxisY.StripLines.Add(line1)
-        Chart1.ChartAreas(0).AxisY.StripLines.Clear()
 
         Chart2.ChartAreas(0).AxisY.StripLines.Add(line1)
-        Chart2.ChartAreas(0).AxisY.StripLines.Clear()
 
         Dim line2 As New StripLine()
         line2.IntervalOffset = maxTol
