@@ -592,11 +592,11 @@ Partial Public Class Alarm
         Try
             System.Diagnostics.Process.Start(Application.StartupPath & "\UPDATE.exe")
             ' This waits one second on the UI thread between the two launches. If UPDATE.exe fails
-            ' to start, UPLOAD.exe is not started either, and no error is shown.
+            ' to start, UPLOAD.exe is not started either, and the error is shown.
             Thread.Sleep(1000)
             System.Diagnostics.Process.Start(Application.StartupPath & "\UPLOAD.exe")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "系统提示")
         End Try
     End Sub
 

@@ -310,7 +310,7 @@ Partial Public Class Alarm
     Private Sub Timer_UPDATE_Tick(sender As Object, e As EventArgs) Handles Timer_UPDATE.Tick
         Try
             ' If UPDATE.exe fails to start, the exception skips the UPLOAD.exe start on this tick
-            ' too. Errors are swallowed, so a missing file fails silently.
+            ' too, and the error is shown.
             System.Diagnostics.Process.Start(Application.StartupPath & "\UPDATE.exe")
             ' UPLOAD.exe starts one second after UPDATE.exe is launched, not after it finishes.
             ' The form does not respond during that second.
@@ -318,7 +318,7 @@ Partial Public Class Alarm
             System.Diagnostics.Process.Start(Application.StartupPath & "\UPLOAD.exe")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "系统提示")
         End Try
     End Sub
 
