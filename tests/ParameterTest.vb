@@ -1,17 +1,23 @@
 Public Class ParameterTest
     Inherits FormTest
 
-    ''' <summary>Clicks 管理员登录 and, inside the modal login dialog, clicks the given button after typing the password; returns the dialog.</summary>
+    ''' <summary>
+    ''' Clicks 管理员登录 and, inside the modal login dialog, clicks the given button after typing the
+    ''' password; when that leaves a message box or the dialog open, closes them; returns the dialog.
+    ''' </summary>
     Private Function Login(password As String, answer As Func(Of Global.Alarm.Form_Login, Button)) As Global.Alarm.Form_Login
         Dim driver As New Timer With {.Interval = 100}
         Dim dialog As Global.Alarm.Form_Login = Nothing
         AddHandler driver.Tick,
             Sub()
+                If dialog IsNot Nothing Then
+                    Application.OpenForms.Cast(Of Form).Last().Close()
+                    Return
+                End If
                 dialog = Application.OpenForms.OfType(Of Global.Alarm.Form_Login).FirstOrDefault()
                 If dialog Is Nothing Then Return
-                driver.Stop()
                 dialog.TB_Password.Text = password
-                answer(dialog).PerformClick()
+                dialog.BeginInvoke(Sub() answer(dialog).PerformClick())
             End Sub
         driver.Start()
         Form.Tab_Control.SelectedTab = Form.Tab_SET
@@ -36,6 +42,19 @@ Public Class ParameterTest
         Form.Timer_Login.Interval = 100
         Assert.True(Pump(Function() Form.Btn_Login.Text = "管理员登录", 2))
         Assert.False(Form.Btn_Speed.Enabled Or Form.TB_Speed12.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheLoginPasswordIsTheSettingAndAnyOtherIsRefused()
+        Global.Alarm.My.MySettings.Default("LoginPassword") = "B7"
+        Try
+            Login("CA04", Function(dialog) dialog.Btn_Accept)
+            Assert.Equal("管理员登录", Form.Btn_Login.Text)
+            Login("b7", Function(dialog) dialog.Btn_Accept)
+            Assert.Equal("登出", Form.Btn_Login.Text)
+        Finally
+            Global.Alarm.My.MySettings.Default.Reload()
+        End Try
     End Sub
 
     <Fact>
