@@ -3,7 +3,7 @@ Public Class Form_Login
     ''' <summary>
     ''' Also runs when Enter is pressed, because this button is the form's AcceptButton.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Btn_Accept.Click
+    Private Sub Btn_Accept_Click(sender As Object, e As EventArgs) Handles Btn_Accept.Click
         If TB_Password.Text = My.Settings.LoginPassword Or TB_Password.Text = LCase(My.Settings.LoginPassword) And TB_Password.Text <> Nothing And TB_Password.Text <> "" Then
             My.Forms.Alarm.Btn_Login.Text = "登出"
             My.Forms.Alarm.TB_Speed1.Enabled = True
