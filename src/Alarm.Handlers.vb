@@ -21,7 +21,7 @@ Partial Public Class Alarm
         Dim User2(1000) As String
         yPoints1.Clear()
         yPoints2.Clear()
-        If PLC_B_StateCollection = True Then
+        If PLC_B_Connected = True Then
             Len = 1000
             ' The 1000-word read fills only indices 0 to 999. Index 1000 stays 0 and is still
             ' charted, so each curve ends on a zero point.
@@ -331,7 +331,7 @@ Partial Public Class Alarm
 
     Public Function DataSend()
         ' Nothing is written when the PLC is not connected, yet True is returned either way.
-        If PLC_B_StateCollection = True Then
+        If PLC_B_Connected = True Then
             ' The limit goes to the PLC in raw counts: 0.1 × 4000 = 400, plus the station offset.
             ' Convert.ToInt32 rounds a Decimal to the nearest whole count, with halves going to
             ' even.

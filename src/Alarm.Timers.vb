@@ -290,7 +290,7 @@ Partial Public Class Alarm
         ' rebuilt on every tick, so it follows the date change at the next tick.
         Password = CStr((DateTime.Now.Year) * 913 + DateTime.Now.Month * DateTime.Now.Day * 913)
 
-        If PLC_B_StateCollection = True Then
+        If PLC_B_Connected = True Then
             If GetFlg() Then
                 Call GetData()
                 ' GetData runs before SetFlg, so the row added below is the record read before the

@@ -27,7 +27,7 @@ Partial Public Class Alarm
     ''' In VB a single As clause after a list of names gives every name that type, so both fields
     ''' are Boolean and both start False.
     ''' </summary>
-    Dim PLC_A_StateCollection, PLC_B_StateCollection As Boolean
+    Dim PLC_A_Connected, PLC_B_Connected As Boolean
     Dim iReturnCode As Integer
     ''' <summary>
     ''' ReadOnly fields can be assigned only in their declaration or in a constructor of this class.
@@ -89,11 +89,11 @@ Partial Public Class Alarm
         PLC_A = New ActUtlTypeLib.ActUtlTypeClass()
         PLC_A.ActLogicalStationNumber = iLogicalStationNumber_A
         iReturnCode = PLC_A.Open()
-        PLC_A_StateCollection = (iReturnCode = 0)
+        PLC_A_Connected = (iReturnCode = 0)
         PLC_B = New ActUtlTypeLib.ActUtlTypeClass()
         PLC_B.ActLogicalStationNumber = iLogicalStationNumber_B
         iReturnCode = PLC_B.Open()
-        PLC_B_StateCollection = (iReturnCode = 0)
+        PLC_B_Connected = (iReturnCode = 0)
 
         InitChart()
         InitData()
