@@ -12,13 +12,11 @@ Partial Public Class Alarm
     ''' </summary>
     Public Sub GetData()
 
-        Dim LengthCollection, LengthCollection2 As Integer
+        Dim ReturnCode1, ReturnCode2 As Integer
         Dim Position1, Position2 As Integer
         Dim Len As Integer = 0
         Dim Get1(1000) As Short
         Dim Get2(1000) As Short
-        Dim User1(1000) As String
-        Dim User2(1000) As String
         yPoints1.Clear()
         yPoints2.Clear()
         If PLC_B_Connected = True Then
@@ -27,17 +25,17 @@ Partial Public Class Alarm
             ' charted, so each curve ends on a zero point.
             Get1(Len) = 0
             Get2(Len) = 0
-            LengthCollection = PLC_B.ReadDeviceBlock2("D1002", 1000, Get1(0))
-            LengthCollection2 = PLC_B.ReadDeviceBlock2("D4002", 1000, Get2(0))
+            ReturnCode1 = PLC_B.ReadDeviceBlock2("D1002", Len, Get1(0))
+            ReturnCode2 = PLC_B.ReadDeviceBlock2("D4002", Len, Get2(0))
             ' A nonzero return code from either read leaves before charting, judging or saving,
             ' with yPoints1 and yPoints2 already emptied. The FlgShow flags are never reset here,
             ' so once set they stay set.
-            If LengthCollection = 0 Then
+            If ReturnCode1 = 0 Then
                 FlgShow1 = True
             Else
                 Exit Sub
             End If
-            If LengthCollection2 = 0 Then
+            If ReturnCode2 = 0 Then
                 FlgShow2 = True
             Else
                 Exit Sub
@@ -47,7 +45,6 @@ Partial Public Class Alarm
         ' gets a single point built from the unread, zero-filled element 0. A station whose flag
         ' was never set keeps an empty list, and Max in DataHandler throws on it.
         If FlgShow1 = True Then
-            User1(0) = Convert.ToChar(Len)
             For Position1 = 0 To Len
                 ' Only readings above the offset are reduced, so the subtraction never makes a
                 ' value negative. A reading at or below the offset counts as zero.
@@ -60,12 +57,10 @@ Partial Public Class Alarm
                 ' removed. For example, raw 480 with offset 80 gives 400, which is 0.1. DataSend
                 ' uses the same 4000 factor and offset in reverse, so change both together.
                 yPoints1.Add(Convert.ToDouble(Get1(Position1)) / 4000)
-                User1(Position1) = Get1(Position1).ToString
             Next
         End If
 
         If FlgShow2 = True Then
-            User2(0) = Convert.ToChar(Len)
             For Position2 = 0 To Len
                 If Get2(Position2) > Data_Offset2 Then
                     Get2(Position2) = Get2(Position2) - Data_Offset2
@@ -73,7 +68,6 @@ Partial Public Class Alarm
                     Get2(Position2) = 0
                 End If
                 yPoints2.Add(Convert.ToDouble(Get2(Position2)) / 4000)
-                User2(Position2) = Get2(Position2).ToString
             Next
         End If
 
@@ -112,19 +106,19 @@ Partial Public Class Alarm
             Directory.CreateDirectory("C:\SaveData")
         End If
         ' One log file per calendar day, named year-month-day.txt.
-        Dim tmp As String = "C:\SaveData\" & DateTime.Now.ToString("yyyy") & "-" & DateTime.Now.ToString("MM") & "-" & DateTime.Now.ToString("dd") & ".txt"
+        Dim fileName As String = "C:\SaveData\" & DateTime.Now.ToString("yyyy") & "-" & DateTime.Now.ToString("MM") & "-" & DateTime.Now.ToString("dd") & ".txt"
         Dim Time As String = DateTime.Now.ToString()
 
         Dim data As String = "扭矩1:（" & max1.ToString("#0.00000") & " N·M）,扭矩2:（" & max2.ToString("#0.00000") & " N·M）" & _
                              "咬合量1:（" & gap1.ToString() & " MM）,咬合量2:（" & gap2.ToString() & " MM）"
 
-        Handle_File.SaveDataLine(Password, tmp, data & "  " & Time, False)
+        Handle_File.SaveDataLine(Password, fileName, data & "  " & Time, False)
     End Sub
 
     Public Sub SaveData(ByVal Value As String)
-        Dim tmp As String = "C:\MINEZA.log"
+        Dim fileName As String = "C:\MINEZA.log"
         Dim Time As String = DateTime.Now.ToString()
-        Handle_File.SaveDataLine(Password, tmp, Value & "  " & Time, False)
+        Handle_File.SaveDataLine(Password, fileName, Value & "  " & Time, False)
     End Sub
 
     Private Sub LoadLicense(ByRef ID As String, ByRef IDPassword As String, ByRef license As String)
@@ -150,23 +144,22 @@ Partial Public Class Alarm
     End Sub
 
     Public Function GetFlg()
-        Dim LengthCollection, Position As Integer
+        Dim ReturnCode, Position As Integer
         Dim Len As Integer = 1
         Dim Get1(Len) As Short
-        Dim User1(Len) As String
-        User1(0) = Convert.ToChar(Len)
+        Dim FlagText(Len) As String
         Try
-            LengthCollection = PLC_B.ReadDeviceRandom2("M5", Len, Get1(0))
+            ReturnCode = PLC_B.ReadDeviceRandom2("M5", Len, Get1(0))
         Catch ex As Exception
             Return False
         End Try
-        If LengthCollection = 0 Then
+        If ReturnCode = 0 Then
             For Position = 0 To Len
-                User1(Position) = Get1(Position).ToString
+                FlagText(Position) = Get1(Position).ToString
             Next
             ' The result is True only when the read returns 0 and M5 reads 1. A read exception or
             ' a nonzero code gives False.
-            If User1(0) = "1" Then
+            If FlagText(0) = "1" Then
                 Return True
             Else
                 Return False
@@ -177,20 +170,16 @@ Partial Public Class Alarm
     End Function
 
     Public Function SetFlg()
-        Dim LengthCollection As Integer
+        Dim ReturnCode As Integer
         Dim Len As Integer = 1
         Dim Set1(Len) As Short
         Set1(Len) = 0
         Set1(0) = 1
 
-        For Position As Integer = 0 To Len
-            Set1(Position) = Set1(Position)
-        Next
-
         Try
-            ' This writes 1 to M6. True only means the call did not throw; LengthCollection is not
+            ' This writes 1 to M6. True only means the call did not throw; ReturnCode is not
             ' inspected.
-            LengthCollection = PLC_B.WriteDeviceRandom2("M6", Len, Set1(0))
+            ReturnCode = PLC_B.WriteDeviceRandom2("M6", Len, Set1(0))
             Return True
         Catch ex As Exception
             Return False
@@ -313,13 +302,9 @@ Partial Public Class Alarm
 
         ' Every cycle bumps entry 99, which exists only because InitData fills 201 entries.
         ' Calling this before InitData, or after clearing without refilling, throws.
-        Dim xnextx As Integer = Convert.ToInt32(100)
-        yPointsAll1(xnextx - 1) += 1
-        yPointsAll2(xnextx - 1) += 1
-        Dim topNumberOfYTicks1 As Integer = yPointsAll1(xnextx - 1)
-        Dim topNumberOfYTicks2 As Integer = yPointsAll2(xnextx - 1)
-        yPointsAll1(xnextx - 1) = topNumberOfYTicks1
-        yPointsAll2(xnextx - 1) = topNumberOfYTicks2
+        Dim xPoint As Integer = 100
+        yPointsAll1(xPoint - 1) += 1
+        yPointsAll2(xPoint - 1) += 1
 
         FlgSaveData = True
     End Sub
@@ -335,10 +320,10 @@ Partial Public Class Alarm
             ' The limit goes to the PLC in raw counts: 0.1 × 4000 = 400, plus the station offset.
             ' Convert.ToInt32 rounds a Decimal to the nearest whole count, with halves going to
             ' even.
-            Dim tmpData As Integer = Convert.ToInt32(NumUD_Torque.Value * 4000) + Data_Offset1
-            Dim tmpData2 As Integer = Convert.ToInt32(NumUD_Torque.Value * 4000) + Data_Offset2
-            PLC_B.WriteDeviceBlock("D10", 1, tmpData)
-            PLC_B.WriteDeviceBlock("D11", 1, tmpData2)
+            Dim rawLimit1 As Integer = Convert.ToInt32(NumUD_Torque.Value * 4000) + Data_Offset1
+            Dim rawLimit2 As Integer = Convert.ToInt32(NumUD_Torque.Value * 4000) + Data_Offset2
+            PLC_B.WriteDeviceBlock("D10", 1, rawLimit1)
+            PLC_B.WriteDeviceBlock("D11", 1, rawLimit2)
         End If
         Return True
     End Function
