@@ -389,108 +389,108 @@ Partial Public Class Alarm
 
     'Get Data Of Speed
     Private Sub Btn_Refresh_Click(sender As Object, e As EventArgs) Handles Btn_Refresh.Click
-        Dim tmp As Integer
-        PLC_B.ReadDeviceBlock("D20", 1, tmp)
-        TB_Speed1.Text = Convert.ToString(tmp)
-        Dim tmp2 As Integer
-        PLC_B.ReadDeviceBlock("D22", 1, tmp2)
-        TB_Speed2.Text = Convert.ToString(tmp2)
-        Dim tmp3 As Integer
-        PLC_B.ReadDeviceBlock("D24", 1, tmp3)
-        TB_Speed3.Text = Convert.ToString(tmp3)
-        Dim tmp4 As Integer
-        PLC_B.ReadDeviceBlock("D26", 1, tmp4)
-        TB_Speed4.Text = Convert.ToString(tmp4)
-        Dim tmp5 As Integer
-        PLC_B.ReadDeviceBlock("D28", 1, tmp5)
-        TB_Speed5.Text = Convert.ToString(tmp5)
-        Dim tmp6 As Integer
-        PLC_B.ReadDeviceBlock("D30", 1, tmp6)
-        TB_Speed6.Text = Convert.ToString(tmp6)
-        Dim tmp7 As Integer
-        PLC_B.ReadDeviceBlock("D32", 1, tmp7)
-        TB_Speed7.Text = Convert.ToString(tmp7)
-        Dim tmp8 As Integer
-        PLC_B.ReadDeviceBlock("D34", 1, tmp8)
-        TB_Speed8.Text = Convert.ToString(tmp8)
-        Dim tmp9 As Integer
-        PLC_B.ReadDeviceBlock("D36", 1, tmp9)
-        TB_Speed9.Text = Convert.ToString(tmp9)
-        Dim tmp10 As Integer
-        PLC_B.ReadDeviceBlock("D38", 1, tmp10)
-        TB_Speed10.Text = Convert.ToString(tmp10)
-        Dim tmp11 As Integer
-        PLC_B.ReadDeviceBlock("D40", 1, tmp11)
-        TB_Speed11.Text = Convert.ToString(tmp11)
-        Dim tmp12 As Integer
-        PLC_B.ReadDeviceBlock("D42", 1, tmp12)
-        TB_Speed12.Text = Convert.ToString(tmp12)
+        Dim speed1 As Integer
+        PLC_B.ReadDeviceBlock("D20", 1, speed1)
+        TB_Speed1.Text = Convert.ToString(speed1)
+        Dim speed2 As Integer
+        PLC_B.ReadDeviceBlock("D22", 1, speed2)
+        TB_Speed2.Text = Convert.ToString(speed2)
+        Dim speed3 As Integer
+        PLC_B.ReadDeviceBlock("D24", 1, speed3)
+        TB_Speed3.Text = Convert.ToString(speed3)
+        Dim speed4 As Integer
+        PLC_B.ReadDeviceBlock("D26", 1, speed4)
+        TB_Speed4.Text = Convert.ToString(speed4)
+        Dim speed5 As Integer
+        PLC_B.ReadDeviceBlock("D28", 1, speed5)
+        TB_Speed5.Text = Convert.ToString(speed5)
+        Dim speed6 As Integer
+        PLC_B.ReadDeviceBlock("D30", 1, speed6)
+        TB_Speed6.Text = Convert.ToString(speed6)
+        Dim speed7 As Integer
+        PLC_B.ReadDeviceBlock("D32", 1, speed7)
+        TB_Speed7.Text = Convert.ToString(speed7)
+        Dim speed8 As Integer
+        PLC_B.ReadDeviceBlock("D34", 1, speed8)
+        TB_Speed8.Text = Convert.ToString(speed8)
+        Dim speed9 As Integer
+        PLC_B.ReadDeviceBlock("D36", 1, speed9)
+        TB_Speed9.Text = Convert.ToString(speed9)
+        Dim speed10 As Integer
+        PLC_B.ReadDeviceBlock("D38", 1, speed10)
+        TB_Speed10.Text = Convert.ToString(speed10)
+        Dim speed11 As Integer
+        PLC_B.ReadDeviceBlock("D40", 1, speed11)
+        TB_Speed11.Text = Convert.ToString(speed11)
+        Dim speed12 As Integer
+        PLC_B.ReadDeviceBlock("D42", 1, speed12)
+        TB_Speed12.Text = Convert.ToString(speed12)
 
-        Dim tmp13 As Integer
-        PLC_B.ReadDeviceBlock("D44", 1, tmp13)
-        TB_Time.Text = Convert.ToString(tmp13)
+        Dim time As Integer
+        PLC_B.ReadDeviceBlock("D44", 1, time)
+        TB_Time.Text = Convert.ToString(time)
 
-        Dim tmp14 As Integer
+        Dim partCode As Integer
         ' D50 holds the part code, which is shown in CB_PartNumber after the mapping below.
-        PLC_B.ReadDeviceBlock("D50", 1, tmp14)
+        PLC_B.ReadDeviceBlock("D50", 1, partCode)
 
-        Dim tmp15 As Integer
-        PLC_B.ReadDeviceBlock("D60", 1, tmp15)
-        TB_Speed13.Text = Convert.ToString(tmp15)
-        Dim tmp16 As Integer
-        PLC_B.ReadDeviceBlock("D62", 1, tmp16)
-        TB_Speed14.Text = Convert.ToString(tmp16)
-        Dim tmp17 As Integer
-        PLC_B.ReadDeviceBlock("D64", 1, tmp17)
-        TB_Speed15.Text = Convert.ToString(tmp17)
-        Dim tmp18 As Integer
-        PLC_B.ReadDeviceBlock("D66", 1, tmp18)
-        TB_Speed16.Text = Convert.ToString(tmp18)
-        Dim tmp19 As Integer
-        PLC_B.ReadDeviceBlock("D68", 1, tmp19)
-        TB_Speed17.Text = Convert.ToString(tmp19)
-        Dim tmp20 As Integer
-        PLC_B.ReadDeviceBlock("D70", 1, tmp20)
-        TB_Speed18.Text = Convert.ToString(tmp20)
-        Dim tmp21 As Integer
-        PLC_B.ReadDeviceBlock("D72", 1, tmp21)
-        TB_Speed19.Text = Convert.ToString(tmp21)
-        Dim tmp22 As Integer
-        PLC_B.ReadDeviceBlock("D74", 1, tmp22)
-        TB_Speed20.Text = Convert.ToString(tmp22)
-        Dim tmp23 As Integer
-        PLC_B.ReadDeviceBlock("D76", 1, tmp23)
-        TB_Speed21.Text = Convert.ToString(tmp23)
-        Dim tmp24 As Integer
-        PLC_B.ReadDeviceBlock("D78", 1, tmp24)
-        TB_Speed22.Text = Convert.ToString(tmp24)
-        Dim tmp25 As Integer
-        PLC_B.ReadDeviceBlock("D80", 1, tmp25)
-        TB_Speed23.Text = Convert.ToString(tmp25)
-        Dim tmp26 As Integer
-        PLC_B.ReadDeviceBlock("D82", 1, tmp26)
-        TB_Speed24.Text = Convert.ToString(tmp26)
+        Dim speed13 As Integer
+        PLC_B.ReadDeviceBlock("D60", 1, speed13)
+        TB_Speed13.Text = Convert.ToString(speed13)
+        Dim speed14 As Integer
+        PLC_B.ReadDeviceBlock("D62", 1, speed14)
+        TB_Speed14.Text = Convert.ToString(speed14)
+        Dim speed15 As Integer
+        PLC_B.ReadDeviceBlock("D64", 1, speed15)
+        TB_Speed15.Text = Convert.ToString(speed15)
+        Dim speed16 As Integer
+        PLC_B.ReadDeviceBlock("D66", 1, speed16)
+        TB_Speed16.Text = Convert.ToString(speed16)
+        Dim speed17 As Integer
+        PLC_B.ReadDeviceBlock("D68", 1, speed17)
+        TB_Speed17.Text = Convert.ToString(speed17)
+        Dim speed18 As Integer
+        PLC_B.ReadDeviceBlock("D70", 1, speed18)
+        TB_Speed18.Text = Convert.ToString(speed18)
+        Dim speed19 As Integer
+        PLC_B.ReadDeviceBlock("D72", 1, speed19)
+        TB_Speed19.Text = Convert.ToString(speed19)
+        Dim speed20 As Integer
+        PLC_B.ReadDeviceBlock("D74", 1, speed20)
+        TB_Speed20.Text = Convert.ToString(speed20)
+        Dim speed21 As Integer
+        PLC_B.ReadDeviceBlock("D76", 1, speed21)
+        TB_Speed21.Text = Convert.ToString(speed21)
+        Dim speed22 As Integer
+        PLC_B.ReadDeviceBlock("D78", 1, speed22)
+        TB_Speed22.Text = Convert.ToString(speed22)
+        Dim speed23 As Integer
+        PLC_B.ReadDeviceBlock("D80", 1, speed23)
+        TB_Speed23.Text = Convert.ToString(speed23)
+        Dim speed24 As Integer
+        PLC_B.ReadDeviceBlock("D82", 1, speed24)
+        TB_Speed24.Text = Convert.ToString(speed24)
         ' The PLC keeps the part number as four digits, and known codes are shown with a leading
         ' 6, e.g. 3042 as 63042. Unknown codes are shown unchanged. Btn_Speed_Click holds the
         ' reverse list, so the two lists must match.
-        If tmp14 = 3042 Then
-            tmp14 = 63042
-        ElseIf tmp14 = 3355 Then
-            tmp14 = 63355
-        ElseIf tmp14 = 3356 Then
-            tmp14 = 63356
-        ElseIf tmp14 = 3653 Then
-            tmp14 = 63653
-        ElseIf tmp14 = 3656 Then
-            tmp14 = 63656
-        ElseIf tmp14 = 3833 Then
-            tmp14 = 63833
-        ElseIf tmp14 = 3845 Then
-            tmp14 = 63845
-        ElseIf tmp14 = 3888 Then
-            tmp14 = 63888
+        If partCode = 3042 Then
+            partCode = 63042
+        ElseIf partCode = 3355 Then
+            partCode = 63355
+        ElseIf partCode = 3356 Then
+            partCode = 63356
+        ElseIf partCode = 3653 Then
+            partCode = 63653
+        ElseIf partCode = 3656 Then
+            partCode = 63656
+        ElseIf partCode = 3833 Then
+            partCode = 63833
+        ElseIf partCode = 3845 Then
+            partCode = 63845
+        ElseIf partCode = 3888 Then
+            partCode = 63888
         End If
-        CB_PartNumber.Text = Convert.ToString(tmp14)
+        CB_PartNumber.Text = Convert.ToString(partCode)
     End Sub
 
     Private Sub Btn_Speed_Click(sender As Object, e As EventArgs) Handles Btn_Speed.Click
@@ -509,39 +509,39 @@ Partial Public Class Alarm
         Dim speed10 As Int16 = Convert.ToInt16(TB_Speed10.Text)
         Dim speed11 As Int16 = Convert.ToInt16(TB_Speed11.Text)
         Dim speed12 As Int16 = Convert.ToInt16(TB_Speed12.Text)
-        Dim speed13 As Int16 = Convert.ToInt16(TB_Time.Text)
-        ' A part number not in the list leaves speed14 at 0, and D50 then keeps the PLC's part code.
-        Dim speed14 As Int16
+        Dim time As Int16 = Convert.ToInt16(TB_Time.Text)
+        ' A part number not in the list leaves partCode at 0, and D50 then keeps the PLC's part code.
+        Dim partCode As Int16
         If CB_PartNumber.Text = "63042" Then
-            speed14 = 3042
+            partCode = 3042
         ElseIf CB_PartNumber.Text = "63355" Then
-            speed14 = 3355
+            partCode = 3355
         ElseIf CB_PartNumber.Text = "63356" Then
-            speed14 = 3356
+            partCode = 3356
         ElseIf CB_PartNumber.Text = "63653" Then
-            speed14 = 3653
+            partCode = 3653
         ElseIf CB_PartNumber.Text = "63656" Then
-            speed14 = 3656
+            partCode = 3656
         ElseIf CB_PartNumber.Text = "63833" Then
-            speed14 = 3833
+            partCode = 3833
         ElseIf CB_PartNumber.Text = "63845" Then
-            speed14 = 3845
+            partCode = 3845
         ElseIf CB_PartNumber.Text = "63888" Then
-            speed14 = 3888
+            partCode = 3888
         End If
 
-        Dim speed15 As Int16 = Convert.ToInt16(TB_Speed13.Text)
-        Dim speed16 As Int16 = Convert.ToInt16(TB_Speed14.Text)
-        Dim speed17 As Int16 = Convert.ToInt16(TB_Speed15.Text)
-        Dim speed18 As Int16 = Convert.ToInt16(TB_Speed16.Text)
-        Dim speed19 As Int16 = Convert.ToInt16(TB_Speed17.Text)
-        Dim speed20 As Int16 = Convert.ToInt16(TB_Speed18.Text)
-        Dim speed21 As Int16 = Convert.ToInt16(TB_Speed19.Text)
-        Dim speed22 As Int16 = Convert.ToInt16(TB_Speed20.Text)
-        Dim speed23 As Int16 = Convert.ToInt16(TB_Speed21.Text)
-        Dim speed24 As Int16 = Convert.ToInt16(TB_Speed22.Text)
-        Dim speed25 As Int16 = Convert.ToInt16(TB_Speed23.Text)
-        Dim speed26 As Int16 = Convert.ToInt16(TB_Speed24.Text)
+        Dim speed13 As Int16 = Convert.ToInt16(TB_Speed13.Text)
+        Dim speed14 As Int16 = Convert.ToInt16(TB_Speed14.Text)
+        Dim speed15 As Int16 = Convert.ToInt16(TB_Speed15.Text)
+        Dim speed16 As Int16 = Convert.ToInt16(TB_Speed16.Text)
+        Dim speed17 As Int16 = Convert.ToInt16(TB_Speed17.Text)
+        Dim speed18 As Int16 = Convert.ToInt16(TB_Speed18.Text)
+        Dim speed19 As Int16 = Convert.ToInt16(TB_Speed19.Text)
+        Dim speed20 As Int16 = Convert.ToInt16(TB_Speed20.Text)
+        Dim speed21 As Int16 = Convert.ToInt16(TB_Speed21.Text)
+        Dim speed22 As Int16 = Convert.ToInt16(TB_Speed22.Text)
+        Dim speed23 As Int16 = Convert.ToInt16(TB_Speed23.Text)
+        Dim speed24 As Int16 = Convert.ToInt16(TB_Speed24.Text)
 
         PLC_B.WriteDeviceBlock2("D20", 1, speed1)
         PLC_B.WriteDeviceBlock2("D22", 1, speed2)
@@ -555,20 +555,20 @@ Partial Public Class Alarm
         PLC_B.WriteDeviceBlock2("D38", 1, speed10)
         PLC_B.WriteDeviceBlock2("D40", 1, speed11)
         PLC_B.WriteDeviceBlock2("D42", 1, speed12)
-        PLC_B.WriteDeviceBlock2("D44", 1, speed13)
-        If speed14 <> 0 Then PLC_B.WriteDeviceBlock2("D50", 1, speed14)
-        PLC_B.WriteDeviceBlock2("D60", 1, speed15)
-        PLC_B.WriteDeviceBlock2("D62", 1, speed16)
-        PLC_B.WriteDeviceBlock2("D64", 1, speed17)
-        PLC_B.WriteDeviceBlock2("D66", 1, speed18)
-        PLC_B.WriteDeviceBlock2("D68", 1, speed19)
-        PLC_B.WriteDeviceBlock2("D70", 1, speed20)
-        PLC_B.WriteDeviceBlock2("D72", 1, speed21)
-        PLC_B.WriteDeviceBlock2("D74", 1, speed22)
-        PLC_B.WriteDeviceBlock2("D76", 1, speed23)
-        PLC_B.WriteDeviceBlock2("D78", 1, speed24)
-        PLC_B.WriteDeviceBlock2("D80", 1, speed25)
-        PLC_B.WriteDeviceBlock2("D82", 1, speed26)
+        PLC_B.WriteDeviceBlock2("D44", 1, time)
+        If partCode <> 0 Then PLC_B.WriteDeviceBlock2("D50", 1, partCode)
+        PLC_B.WriteDeviceBlock2("D60", 1, speed13)
+        PLC_B.WriteDeviceBlock2("D62", 1, speed14)
+        PLC_B.WriteDeviceBlock2("D64", 1, speed15)
+        PLC_B.WriteDeviceBlock2("D66", 1, speed16)
+        PLC_B.WriteDeviceBlock2("D68", 1, speed17)
+        PLC_B.WriteDeviceBlock2("D70", 1, speed18)
+        PLC_B.WriteDeviceBlock2("D72", 1, speed19)
+        PLC_B.WriteDeviceBlock2("D74", 1, speed20)
+        PLC_B.WriteDeviceBlock2("D76", 1, speed21)
+        PLC_B.WriteDeviceBlock2("D78", 1, speed22)
+        PLC_B.WriteDeviceBlock2("D80", 1, speed23)
+        PLC_B.WriteDeviceBlock2("D82", 1, speed24)
         ' The change is logged only after every write has been issued.
         SaveData("修改组装参数")
     End Sub
