@@ -4,8 +4,6 @@ Imports System.Threading.Thread
 Partial Public Class Alarm
     Inherits System.Windows.Forms.Form
 
-    'Windows 窗体设计器所必需的
-
     ''' <summary>
     ''' This fires on every text change, both when GetData_Timer_Tick sets it and on each keystroke.
     ''' Only an exact match of one of the eight part numbers loads values; any other text leaves all
