@@ -15,18 +15,18 @@ Partial Public Class Alarm
         Dim ReturnCode1, ReturnCode2 As Integer
         Dim Position1, Position2 As Integer
         Dim Len As Integer = 0
-        Dim Get1(1000) As Short
-        Dim Get2(1000) As Short
+        Dim Raw1(1000) As Short
+        Dim Raw2(1000) As Short
         yPoints1.Clear()
         yPoints2.Clear()
         If PLC_B_Connected = True Then
             Len = 1000
             ' The 1000-word read fills only indices 0 to 999. Index 1000 stays 0 and is still
             ' charted, so each curve ends on a zero point.
-            Get1(Len) = 0
-            Get2(Len) = 0
-            ReturnCode1 = PLC_B.ReadDeviceBlock2("D1002", Len, Get1(0))
-            ReturnCode2 = PLC_B.ReadDeviceBlock2("D4002", Len, Get2(0))
+            Raw1(Len) = 0
+            Raw2(Len) = 0
+            ReturnCode1 = PLC_B.ReadDeviceBlock2("D1002", Len, Raw1(0))
+            ReturnCode2 = PLC_B.ReadDeviceBlock2("D4002", Len, Raw2(0))
             ' A nonzero return code from either read leaves before charting, judging or saving,
             ' with yPoints1 and yPoints2 already emptied. The FlgShow flags are never reset here,
             ' so once set they stay set.
@@ -48,26 +48,26 @@ Partial Public Class Alarm
             For Position1 = 0 To Len
                 ' Only readings above the offset are reduced, so the subtraction never makes a
                 ' value negative. A reading at or below the offset counts as zero.
-                If Get1(Position1) > Data_Offset1 Then
-                    Get1(Position1) = Get1(Position1) - Data_Offset1
+                If Raw1(Position1) > Data_Offset1 Then
+                    Raw1(Position1) = Raw1(Position1) - Data_Offset1
                 Else
-                    Get1(Position1) = 0
+                    Raw1(Position1) = 0
                 End If
                 ' Raw counts become torque by dividing by 4000, after the station offset is
                 ' removed. For example, raw 480 with offset 80 gives 400, which is 0.1. DataSend
                 ' uses the same 4000 factor and offset in reverse, so change both together.
-                yPoints1.Add(Convert.ToDouble(Get1(Position1)) / 4000)
+                yPoints1.Add(Convert.ToDouble(Raw1(Position1)) / 4000)
             Next
         End If
 
         If FlgShow2 = True Then
             For Position2 = 0 To Len
-                If Get2(Position2) > Data_Offset2 Then
-                    Get2(Position2) = Get2(Position2) - Data_Offset2
+                If Raw2(Position2) > Data_Offset2 Then
+                    Raw2(Position2) = Raw2(Position2) - Data_Offset2
                 Else
-                    Get2(Position2) = 0
+                    Raw2(Position2) = 0
                 End If
-                yPoints2.Add(Convert.ToDouble(Get2(Position2)) / 4000)
+                yPoints2.Add(Convert.ToDouble(Raw2(Position2)) / 4000)
             Next
         End If
 
@@ -146,16 +146,16 @@ Partial Public Class Alarm
     Public Function GetFlg()
         Dim ReturnCode, Position As Integer
         Dim Len As Integer = 1
-        Dim Get1(Len) As Short
+        Dim Flags(Len) As Short
         Dim FlagText(Len) As String
         Try
-            ReturnCode = PLC_B.ReadDeviceRandom2("M5", Len, Get1(0))
+            ReturnCode = PLC_B.ReadDeviceRandom2("M5", Len, Flags(0))
         Catch ex As Exception
             Return False
         End Try
         If ReturnCode = 0 Then
             For Position = 0 To Len
-                FlagText(Position) = Get1(Position).ToString
+                FlagText(Position) = Flags(Position).ToString
             Next
             ' The result is True only when the read returns 0 and M5 reads 1. A read exception or
             ' a nonzero code gives False.
@@ -172,14 +172,14 @@ Partial Public Class Alarm
     Public Function SetFlg()
         Dim ReturnCode As Integer
         Dim Len As Integer = 1
-        Dim Set1(Len) As Short
-        Set1(Len) = 0
-        Set1(0) = 1
+        Dim Flags(Len) As Short
+        Flags(Len) = 0
+        Flags(0) = 1
 
         Try
             ' This writes 1 to M6. True only means the call did not throw; ReturnCode is not
             ' inspected.
-            ReturnCode = PLC_B.WriteDeviceRandom2("M6", Len, Set1(0))
+            ReturnCode = PLC_B.WriteDeviceRandom2("M6", Len, Flags(0))
             Return True
         Catch ex As Exception
             Return False
